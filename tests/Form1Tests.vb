@@ -1,4 +1,4 @@
-' One test a job of ../shared/JOBS.md, through Form1 as the program makes it, with each event
+' One test for each thing the program does, through Form1 as the program makes it, with each event
 ' raised through the control so that the form's Handles wiring is what runs.
 Public Class Form1Tests
 
